@@ -1,0 +1,81 @@
+Imports System.Net.NetworkInformation
+Public Class Form1
+    Dim tint As Integer = 100
+    Dim test(1000000000) As Boolean
+    Dim int As Integer = 0
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Form2.ProgressBar1.Style = ProgressBarStyle.Marquee
+        Form2.Show()
+        Me.WindowState = FormWindowState.Minimized
+        tint = TextBox3.Text
+        TextBox1.ReadOnly = True
+        TextBox3.ReadOnly = True
+        Button1.Enabled = False
+        Form2.ProgressBar1.Maximum = tint
+        Timer1.Start()
+    End Sub
+    Private Sub web_test()
+        Dim pinger As Ping = New Ping
+        Dim reply As PingReply = pinger.Send(TextBox1.Text, 100)
+        Try
+            If reply.Status = IPStatus.Success Then
+                test.SetValue(True, int)
+            Else
+                test.SetValue(False, int)
+            End If
+        Catch ex As Exception
+            test.SetValue(False, int)
+        End Try
+        Try
+            int += 1
+            ' Marquee runs only until the first result, then the bar shows real progress.
+            Form2.ProgressBar1.Style = ProgressBarStyle.Blocks
+            Form2.ProgressBar1.Value = int
+        Catch ex As Exception
+
+        End Try
+        If int = tint Then
+            Form2.Close()
+            Me.WindowState = FormWindowState.Normal
+            ' Reset before results are read so the next run fills from index 0.
+            int = 0
+            TextBox1.ReadOnly = False
+            TextBox3.ReadOnly = False
+            Button1.Enabled = True
+            Form2.ProgressBar1.Value = int
+            Dim off As Integer = 0
+            For i = 0 To tint - 1
+                If test(i) = False Then
+                    off += 1
+                End If
+            Next
+            ' Successes are the count minus failures, so OK plus ERROR always equals ALL.
+            Dim con As Integer = tint
+            For i = 0 To tint - 1
+                If test(i) = False Then
+                    con -= 1
+                End If
+            Next
+            ' Double division rounded into an Integer, e.g. 1 failure of 3 gives 33.33, shown as
+            ' 33%.
+            Dim offp As Integer = (off / tint) * 100
+            Dim conp As Integer = (con / tint) * 100
+            Dim enter As String = My.Resources.enter
+            TextBox2.Text = "ALL=" & tint.ToString & " (100%)" & enter & "OK=" & con & " (" & conp.ToString & "%)" & enter & "ERROR=" & off & " (" & offp.ToString & "%)"
+        Else
+            ' Each attempt recurses once more until the counter reaches the count, so one run adds
+            ' one stack frame per ping.
+            web_test()
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' The timer is stopped first so one tick runs the whole batch once.
+        Timer1.Stop()
+        If My.Computer.Network.IsAvailable = False Then
+            MsgBox("ERROR is not connect to internet!", MsgBoxStyle.Exclamation, "ERROR")
+        Else
+            web_test()
+        End If
+    End Sub
+End Class
