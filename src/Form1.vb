@@ -4,6 +4,7 @@ Public Class Form1
     Dim test(1000000000) As Boolean
     Dim int As Integer = 0
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not Integer.TryParse(TextBox3.Text, tint) OrElse tint < 1 Then Exit Sub
         Form2.ProgressBar1.Style = ProgressBarStyle.Marquee
         Form2.Show()
         Me.WindowState = FormWindowState.Minimized
@@ -16,8 +17,8 @@ Public Class Form1
     End Sub
     Private Sub web_test()
         Dim pinger As Ping = New Ping
-        Dim reply As PingReply = pinger.Send(TextBox1.Text, 100)
         Try
+            Dim reply As PingReply = pinger.Send(TextBox1.Text, 100)
             If reply.Status = IPStatus.Success Then
                 test.SetValue(True, int)
             Else
@@ -26,6 +27,7 @@ Public Class Form1
         Catch ex As Exception
             test.SetValue(False, int)
         End Try
+        pinger.Dispose()
         Try
             int += 1
             ' Marquee runs only until the first result, then the bar shows real progress.
@@ -62,10 +64,6 @@ Public Class Form1
             Dim conp As Integer = (con / tint) * 100
             Dim enter As String = My.Resources.enter
             TextBox2.Text = "ALL=" & tint.ToString & " (100%)" & enter & "OK=" & con & " (" & conp.ToString & "%)" & enter & "ERROR=" & off & " (" & offp.ToString & "%)"
-        Else
-            ' Each attempt recurses once more until the counter reaches the count, so one run adds
-            ' one stack frame per ping.
-            web_test()
         End If
     End Sub
 
@@ -75,7 +73,10 @@ Public Class Form1
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("ERROR is not connect to internet!", MsgBoxStyle.Exclamation, "ERROR")
         Else
-            web_test()
+            ' One call a ping, until the last one has shown the results and enabled Test again.
+            Do
+                web_test()
+            Loop Until Button1.Enabled
         End If
     End Sub
 End Class
