@@ -1,18 +1,18 @@
 Imports System.Net.NetworkInformation
 Public Class Form1
-    Dim tint As Integer = 100
-    Dim test(1000000000) As Boolean
-    Dim int As Integer = 0
+    Dim count As Integer = 100
+    Dim results(1000000000) As Boolean
+    Dim index As Integer = 0
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If Not Integer.TryParse(TextBox3.Text, tint) OrElse tint < 1 Then Exit Sub
+        If Not Integer.TryParse(TextBox3.Text, count) OrElse count < 1 Then Exit Sub
         Form2.ProgressBar1.Style = ProgressBarStyle.Marquee
         Form2.Show()
         Me.WindowState = FormWindowState.Minimized
-        tint = TextBox3.Text
+        count = TextBox3.Text
         TextBox1.ReadOnly = True
         TextBox3.ReadOnly = True
         Button1.Enabled = False
-        Form2.ProgressBar1.Maximum = tint
+        Form2.ProgressBar1.Maximum = count
         Timer1.Start()
     End Sub
     Private Sub web_test()
@@ -20,50 +20,50 @@ Public Class Form1
         Try
             Dim reply As PingReply = pinger.Send(TextBox1.Text, 100)
             If reply.Status = IPStatus.Success Then
-                test.SetValue(True, int)
+                results.SetValue(True, index)
             Else
-                test.SetValue(False, int)
+                results.SetValue(False, index)
             End If
         Catch ex As Exception
-            test.SetValue(False, int)
+            results.SetValue(False, index)
         End Try
         pinger.Dispose()
         Try
-            int += 1
+            index += 1
             ' Marquee runs only until the first result, then the bar shows real progress.
             Form2.ProgressBar1.Style = ProgressBarStyle.Blocks
-            Form2.ProgressBar1.Value = int
+            Form2.ProgressBar1.Value = index
         Catch ex As Exception
 
         End Try
-        If int = tint Then
+        If index = count Then
             Form2.Close()
             Me.WindowState = FormWindowState.Normal
             ' Reset before results are read so the next run fills from index 0.
-            int = 0
+            index = 0
             TextBox1.ReadOnly = False
             TextBox3.ReadOnly = False
             Button1.Enabled = True
-            Form2.ProgressBar1.Value = int
+            Form2.ProgressBar1.Value = index
             Dim off As Integer = 0
-            For i = 0 To tint - 1
-                If test(i) = False Then
+            For i = 0 To count - 1
+                If results(i) = False Then
                     off += 1
                 End If
             Next
             ' Successes are the count minus failures, so OK plus ERROR always equals ALL.
-            Dim con As Integer = tint
-            For i = 0 To tint - 1
-                If test(i) = False Then
+            Dim con As Integer = count
+            For i = 0 To count - 1
+                If results(i) = False Then
                     con -= 1
                 End If
             Next
             ' Double division rounded into an Integer, e.g. 1 failure of 3 gives 33.33, shown as
             ' 33%.
-            Dim offp As Integer = (off / tint) * 100
-            Dim conp As Integer = (con / tint) * 100
+            Dim offp As Integer = (off / count) * 100
+            Dim conp As Integer = (con / count) * 100
             Dim enter As String = My.Resources.enter
-            TextBox2.Text = "ALL=" & tint.ToString & " (100%)" & enter & "OK=" & con & " (" & conp.ToString & "%)" & enter & "ERROR=" & off & " (" & offp.ToString & "%)"
+            TextBox2.Text = "ALL=" & count.ToString & " (100%)" & enter & "OK=" & con & " (" & conp.ToString & "%)" & enter & "ERROR=" & off & " (" & offp.ToString & "%)"
         End If
     End Sub
 
