@@ -20,12 +20,12 @@ Public Class Form1
         Try
             Dim reply As PingReply = pinger.Send(TextBox1.Text, 100)
             If reply.Status = IPStatus.Success Then
-                results.SetValue(True, index)
+                results(index) = True
             Else
-                results.SetValue(False, index)
+                results(index) = False
             End If
         Catch ex As Exception
-            results.SetValue(False, index)
+            results(index) = False
         End Try
         pinger.Dispose()
         Try
