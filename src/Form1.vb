@@ -8,7 +8,6 @@ Public Class Form1
         Form2.ProgressBar1.Style = ProgressBarStyle.Marquee
         Form2.Show()
         Me.WindowState = FormWindowState.Minimized
-        count = TextBox3.Text
         TextBox1.ReadOnly = True
         TextBox3.ReadOnly = True
         Button1.Enabled = False
